@@ -1,0 +1,101 @@
+Partial Public Class frm_convertor_valutar
+    Inherits System.Windows.Forms.Form
+
+#Region "Actiunile formularului"
+
+    ''' <summary>
+    ''' Escape goes through the exit button, which hides to the tray rather than ending the process.
+    ''' </summary>
+    Private Sub frm_convertor_valutar_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
+        ' Buton Iesire - Esc
+        If e.KeyCode = System.Windows.Forms.Keys.Escape Then
+            btn_iesire.PerformClick()
+        End If
+    End Sub
+
+    Private Sub frm_ecurrency_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' This runs first in Load, so an auto-started window is already hidden while rates and
+        ' settings load behind it.
+        verificare_pornire_automata()
+        afisare_versiune()
+        incarcare_limbaj()
+        copyright()
+        preluare_curs_bnr_actual()
+        deselectare_valute()
+        verificare_tva_adaos_salvat()
+
+        txt_valoare_moneda.Select()
+
+        obtinere_numar_rulari_aplicatie()
+    End Sub
+
+#Region "Inchidere Application"
+    Private Sub frm_convertor_valutar_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        ' End exits at once during a Windows shutdown. Otherwise the close would be cancelled
+        ' below, and the app would not exit with the session.
+        If e.CloseReason = CloseReason.WindowsShutDown Then
+            End
+        Else
+            If My.Forms.frm_indici_tranzactii_forex.Visible = True Then
+                My.Forms.frm_indici_tranzactii_forex.Close()
+            End If
+            WindowState = FormWindowState.Minimized
+            ' The close is cancelled, so the process keeps running with only the tray icon
+            ' visible.
+            e.Cancel = True
+            Me.Visible = False
+            Me.ShowInTaskbar = False
+            NotifyIcon.Visible = True
+            ' NotifyIcon.Text allows at most 63 characters in .NET Framework and throws
+            ' ArgumentException beyond that. The tooltip shows the result box as it is at this
+            ' moment.
+            NotifyIcon.Text = "Convertorul Valutar" & vbCrLf & wnd_not_value & ": " & txt_valoare_rezultata.Text
+        End If
+    End Sub
+
+
+#End Region
+
+#Region "Butoanele din formular"
+
+#Region "Copiere Valoare Convertita"
+    Private Sub btn_copiere_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_copiere.Click
+        ' The clipboard is cleared first, so an empty result leaves it empty instead of keeping
+        ' earlier content.
+        Clipboard.Clear()
+        txt_valoare_rezultata.SelectAll()
+        txt_valoare_rezultata.Copy()
+    End Sub
+#End Region
+
+#Region "Inchide Aplicatia"
+    Private Sub btn_iesire_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_iesire.Click
+        Close()
+    End Sub
+
+#End Region
+
+#End Region
+
+#Region "Verificare Conditii Formular"
+
+#Region "Verificare Pornire Automata"
+    ''' <summary>
+    ''' Closing here runs FormClosing, which cancels the close and hides the form to the tray. With
+    ''' auto-start set to "1", the app therefore starts hidden, and the rest of Load still runs.
+    ''' </summary>
+    Private Sub verificare_pornire_automata()
+        If My.Settings.pornire_automata = "1" Then
+            Me.Close()
+        Else
+            Exit Sub
+        End If
+    End Sub
+
+#End Region
+
+#End Region
+
+#End Region
+
+End Class

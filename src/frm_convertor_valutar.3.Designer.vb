@@ -1,0 +1,50 @@
+Partial Class frm_convertor_valutar
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents lbl_uah As System.Windows.Forms.Label
+    Friend WithEvents lbl_uah_uah As System.Windows.Forms.Label
+    Friend WithEvents lbl_xau As System.Windows.Forms.Label
+    Friend WithEvents lbl_xau_xau As System.Windows.Forms.Label
+    Friend WithEvents lbl_xdr As System.Windows.Forms.Label
+    Friend WithEvents lbl_xdr_xdr As System.Windows.Forms.Label
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents lbl_egp As System.Windows.Forms.Label
+    Friend WithEvents lbl_egp_egp As System.Windows.Forms.Label
+    Friend WithEvents lbl_huf As System.Windows.Forms.Label
+    Friend WithEvents lbl_huf_huf As System.Windows.Forms.Label
+    Friend WithEvents LineShape6 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents lkl_bnr As System.Windows.Forms.LinkLabel
+    Friend WithEvents txt_tva As System.Windows.Forms.TextBox
+    Friend WithEvents lbl_valuta As System.Windows.Forms.Label
+    Friend WithEvents lbl_adaos As System.Windows.Forms.Label
+    Friend WithEvents txt_adaos As System.Windows.Forms.TextBox
+    Friend WithEvents lbl_tva As System.Windows.Forms.Label
+    Friend WithEvents txt_moneda As System.Windows.Forms.TextBox
+    Friend WithEvents lbl_valoare As System.Windows.Forms.Label
+    Friend WithEvents btn_copiere As System.Windows.Forms.Button
+    Friend WithEvents txt_valoare_rezultata As System.Windows.Forms.TextBox
+    Friend WithEvents txt_valoare_moneda As System.Windows.Forms.TextBox
+    Friend WithEvents lbl_valoare_in_ron As System.Windows.Forms.Label
+    Friend WithEvents btn_iesire As System.Windows.Forms.Button
+    Friend WithEvents txt_rata As System.Windows.Forms.TextBox
+    Friend WithEvents lbl_rata As System.Windows.Forms.Label
+    Friend WithEvents lbl_valoare_valuta As System.Windows.Forms.Label
+    Friend WithEvents OptiuniToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PersonalizareToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SpuneUnuiPrietenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ActualizareCursToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AjutorToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DespreToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PaginaWebToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TrimitePropunereToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RaportareEroriToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents lkl_copyright As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents lbl_ultima_actualizare As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents ActualizareCursToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents lbs_versiune As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents lkl_spune_unui_prieten As System.Windows.Forms.LinkLabel
+End Class
