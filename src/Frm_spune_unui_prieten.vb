@@ -59,7 +59,7 @@ Public Class frm_spune_unui_prieten
             message.Body = String.Format("<font face='Microsoft Sans Serif'><h1>Salut " + System.Net.WebUtility.HtmlEncode(txt_numele_prietenului.Text) + "</h1><p>" + System.Net.WebUtility.HtmlEncode(txt_mesaj.Text) + ".</p><br><br>Mesaj expediat cu ajutorul Convertorului Valutar disponibil la <a href='http://www.weldator.ro'>www.weldator.ro</a></font>")
             message.Priority = MailPriority.High
 
-            client = New SmtpClient("mail.weldator.ro")
+            client = New SmtpClient(My.Settings.server_smtp)
 
             client.Credentials = New System.Net.NetworkCredential("infoaplicatie@weldator.ro", "SMTP_PASSWORD_PLACEHOLDER")
             client.Port = 25

@@ -78,8 +78,8 @@ Partial Public Class frm_convertor_valutar
                         wnd_cov_mnu_report_an_error = reader.ReadLine.Trim
                         raporteaza_eroare_tsmi.Text = wnd_cov_mnu_report_an_error
                     ElseIf directie = "[WND_COV_MNU_MBM_WEBPAGE]" Then
-                        wnd_cov_mnu_mbm_webpage = reader.ReadLine.Trim
-                        pagina_weldator_tsmi.Text = wnd_cov_mnu_mbm_webpage
+                        wnd_cov_mnu_soldafen_webpage = reader.ReadLine.Trim
+                        pagina_weldator_tsmi.Text = wnd_cov_mnu_soldafen_webpage
                     ElseIf directie = "[WND_COV_BDY_CURRENCY_VALUES]" Then
                         wnd_cov_bdy_currency_values = reader.ReadLine.Trim
                         ' Kept only in a message field for text built elsewhere; no control is set
