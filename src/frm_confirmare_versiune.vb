@@ -5,7 +5,7 @@ Public Class frm_confirmare_versiune
         ' Any error deleting the marker is ignored so the application still exits; a missing file
         ' raises none.
         Try
-            System.IO.File.Delete("c:\temp\vr.mbm")
+            System.IO.File.Delete("c:\temp\vr.soldafen")
         Catch ex As Exception
 
         End Try

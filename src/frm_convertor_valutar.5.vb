@@ -375,7 +375,7 @@ Partial Public Class frm_convertor_valutar
     ''' highlight and txt_rata before calculare runs here. lbl_valoare_valuta takes its text from
     ''' the rate label, so that label must already hold the loaded rate.
     ''' </summary>
-    Private Sub lbl_aud_aud_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub lbl_aud_aud_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lbl_aud_aud.MouseClick
         'selectare moneda
         txt_moneda.Text = "AUD" : lbl_valoare_valuta.Text = lbl_aud.Text
         calculare()
@@ -385,165 +385,165 @@ Partial Public Class frm_convertor_valutar
     ''' The hand cursor marks the label as clickable. It is set on the whole form and reset in
     ''' MouseLeave, so every hover pair has to restore Default.
     ''' </summary>
-    Private Sub lbl_aud_aud_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lbl_aud_aud_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lbl_aud_aud.MouseEnter
         Me.Cursor = Cursors.Hand
     End Sub
 
-    Private Sub lbl_aud_aud_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lbl_aud_aud_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lbl_aud_aud.MouseLeave
         Me.Cursor = Cursors.Default
     End Sub
 
-    Private Sub lbl_aud_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub lbl_aud_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lbl_aud.MouseClick
         'selectare moneda
         txt_moneda.Text = "AUD" : lbl_valoare_valuta.Text = lbl_aud.Text
         calculare()
     End Sub
 
-    Private Sub lbl_aud_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lbl_aud_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lbl_aud.MouseEnter
         Me.Cursor = Cursors.Hand
     End Sub
 
-    Private Sub lbl_aud_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lbl_aud_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lbl_aud.MouseLeave
         Me.Cursor = Cursors.Default
     End Sub
 
-    Private Sub lbl_bgn_bgn_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub lbl_bgn_bgn_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lbl_bgn_bgn.MouseClick
         'selectare moneda
         txt_moneda.Text = "BGN" : lbl_valoare_valuta.Text = lbl_bgn.Text
         calculare()
     End Sub
 
-    Private Sub lbl_bgn_bgn_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lbl_bgn_bgn_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lbl_bgn_bgn.MouseEnter
         Me.Cursor = Cursors.Hand
     End Sub
 
-    Private Sub lbl_bgn_bgn_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lbl_bgn_bgn_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lbl_bgn_bgn.MouseLeave
         Me.Cursor = Cursors.Default
     End Sub
 
-    Private Sub lbl_bgn_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub lbl_bgn_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lbl_bgn.MouseClick
         'selectare moneda
         txt_moneda.Text = "BGN" : lbl_valoare_valuta.Text = lbl_bgn.Text
         calculare()
     End Sub
 
-    Private Sub lbl_bgn_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lbl_bgn_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lbl_bgn.MouseEnter
         Me.Cursor = Cursors.Hand
     End Sub
 
-    Private Sub lbl_bgn_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lbl_bgn_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lbl_bgn.MouseLeave
         Me.Cursor = Cursors.Default
     End Sub
 
-    Private Sub lbl_cad_cad_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub lbl_cad_cad_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lbl_cad_cad.MouseClick
         'selectare moneda
         txt_moneda.Text = "CAD" : lbl_valoare_valuta.Text = lbl_cad.Text
         calculare()
     End Sub
 
-    Private Sub lbl_cad_cad_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lbl_cad_cad_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lbl_cad_cad.MouseEnter
         Me.Cursor = Cursors.Hand
     End Sub
 
-    Private Sub lbl_cad_cad_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lbl_cad_cad_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lbl_cad_cad.MouseLeave
         Me.Cursor = Cursors.Default
     End Sub
 
-    Private Sub lbl_cad_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub lbl_cad_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lbl_cad.MouseClick
         'selectare moneda
         txt_moneda.Text = "CAD" : lbl_valoare_valuta.Text = lbl_cad.Text
         calculare()
     End Sub
 
-    Private Sub lbl_cad_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lbl_cad_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lbl_cad.MouseEnter
         Me.Cursor = Cursors.Hand
     End Sub
 
-    Private Sub lbl_cad_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lbl_cad_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lbl_cad.MouseLeave
         Me.Cursor = Cursors.Default
     End Sub
 
-    Private Sub lbl_chf_chf_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub lbl_chf_chf_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lbl_chf_chf.MouseClick
         'selectare moneda
         txt_moneda.Text = "CHF" : lbl_valoare_valuta.Text = lbl_chf.Text
         calculare()
     End Sub
 
-    Private Sub lbl_chf_chf_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lbl_chf_chf_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lbl_chf_chf.MouseEnter
         Me.Cursor = Cursors.Hand
     End Sub
 
-    Private Sub lbl_chf_chf_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lbl_chf_chf_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lbl_chf_chf.MouseLeave
         Me.Cursor = Cursors.Default
     End Sub
 
-    Private Sub lbl_chf_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub lbl_chf_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lbl_chf.MouseClick
         'selectare moneda
         txt_moneda.Text = "CHF" : lbl_valoare_valuta.Text = lbl_chf.Text
         calculare()
     End Sub
 
-    Private Sub lbl_chf_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lbl_chf_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lbl_chf.MouseEnter
         Me.Cursor = Cursors.Hand
     End Sub
 
-    Private Sub lbl_chf_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lbl_chf_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lbl_chf.MouseLeave
         Me.Cursor = Cursors.Default
     End Sub
 
-    Private Sub lbl_czk_czk_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub lbl_czk_czk_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lbl_czk_czk.MouseClick
         'selectare moneda
         txt_moneda.Text = "CZK" : lbl_valoare_valuta.Text = lbl_czk.Text
         calculare()
     End Sub
 
-    Private Sub lbl_czk_czk_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lbl_czk_czk_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lbl_czk_czk.MouseEnter
         Me.Cursor = Cursors.Hand
     End Sub
 
-    Private Sub lbl_czk_czk_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lbl_czk_czk_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lbl_czk_czk.MouseLeave
         Me.Cursor = Cursors.Default
     End Sub
 
-    Private Sub lbl_czk_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub lbl_czk_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lbl_czk.MouseClick
         'selectare moneda
         txt_moneda.Text = "CZK" : lbl_valoare_valuta.Text = lbl_czk.Text
         calculare()
     End Sub
 
-    Private Sub lbl_czk_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lbl_czk_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lbl_czk.MouseEnter
         Me.Cursor = Cursors.Hand
     End Sub
 
-    Private Sub lbl_czk_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lbl_czk_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lbl_czk.MouseLeave
         Me.Cursor = Cursors.Default
     End Sub
 
-    Private Sub lbl_dkk_dkk_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub lbl_dkk_dkk_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lbl_dkk_dkk.MouseClick
         'selectare moneda
         txt_moneda.Text = "DKK" : lbl_valoare_valuta.Text = lbl_dkk.Text
         calculare()
     End Sub
 
-    Private Sub lbl_dkk_dkk_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lbl_dkk_dkk_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lbl_dkk_dkk.MouseEnter
         Me.Cursor = Cursors.Hand
     End Sub
 
-    Private Sub lbl_dkk_dkk_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lbl_dkk_dkk_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lbl_dkk_dkk.MouseLeave
         Me.Cursor = Cursors.Default
     End Sub
 
-    Private Sub lbl_dkk_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub lbl_dkk_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lbl_dkk.MouseClick
         'selectare moneda
         txt_moneda.Text = "DKK" : lbl_valoare_valuta.Text = lbl_dkk.Text
         calculare()
     End Sub
 
-    Private Sub lbl_dkk_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lbl_dkk_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lbl_dkk.MouseEnter
         Me.Cursor = Cursors.Hand
     End Sub
 
-    Private Sub lbl_dkk_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lbl_dkk_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lbl_dkk.MouseLeave
         Me.Cursor = Cursors.Default
     End Sub
 
@@ -575,59 +575,59 @@ Partial Public Class frm_convertor_valutar
         Me.Cursor = Cursors.Default
     End Sub
 
-    Private Sub lbl_eur_eur_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub lbl_eur_eur_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lbl_eur_eur.MouseClick
         'selectare moneda
         txt_moneda.Text = "EUR" : lbl_valoare_valuta.Text = lbl_eur.Text
         calculare()
     End Sub
 
-    Private Sub lbl_eur_eur_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lbl_eur_eur_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lbl_eur_eur.MouseEnter
         Me.Cursor = Cursors.Hand
     End Sub
 
-    Private Sub lbl_eur_eur_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lbl_eur_eur_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lbl_eur_eur.MouseLeave
         Me.Cursor = Cursors.Default
     End Sub
 
-    Private Sub lbl_eur_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub lbl_eur_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lbl_eur.MouseClick
         'selectare moneda
         txt_moneda.Text = "EUR" : lbl_valoare_valuta.Text = lbl_eur.Text
         calculare()
     End Sub
 
-    Private Sub lbl_eur_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lbl_eur_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lbl_eur.MouseEnter
         Me.Cursor = Cursors.Hand
     End Sub
 
-    Private Sub lbl_eur_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lbl_eur_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lbl_eur.MouseLeave
         Me.Cursor = Cursors.Default
     End Sub
 
-    Private Sub lbl_gbp_gbp_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub lbl_gbp_gbp_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lbl_gbp_gbp.MouseClick
         'selectare moneda
         txt_moneda.Text = "GBP" : lbl_valoare_valuta.Text = lbl_gbp.Text
         calculare()
     End Sub
 
-    Private Sub lbl_gbp_gbp_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lbl_gbp_gbp_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lbl_gbp_gbp.MouseEnter
         Me.Cursor = Cursors.Hand
     End Sub
 
-    Private Sub lbl_gbp_gbp_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lbl_gbp_gbp_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lbl_gbp_gbp.MouseLeave
         Me.Cursor = Cursors.Default
     End Sub
 
-    Private Sub lbl_gbp_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub lbl_gbp_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lbl_gbp.MouseClick
         'selectare moneda
         txt_moneda.Text = "GBP" : lbl_valoare_valuta.Text = lbl_gbp.Text
         calculare()
     End Sub
 
-    Private Sub lbl_gbp_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lbl_gbp_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lbl_gbp.MouseEnter
         Me.Cursor = Cursors.Hand
     End Sub
 
-    Private Sub lbl_gbp_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lbl_gbp_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lbl_gbp.MouseLeave
         Me.Cursor = Cursors.Default
     End Sub
 
@@ -659,17 +659,17 @@ Partial Public Class frm_convertor_valutar
         Me.Cursor = Cursors.Default
     End Sub
 
-    Private Sub lbl_jpy_jpy_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub lbl_jpy_jpy_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lbl_jpy_jpy.MouseClick
         'selectare moneda
         txt_moneda.Text = "JPY" : lbl_valoare_valuta.Text = lbl_jpy.Text
         calculare()
     End Sub
 
-    Private Sub lbl_jpy_jpy_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lbl_jpy_jpy_MouseEnter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lbl_jpy_jpy.MouseEnter
         Me.Cursor = Cursors.Hand
     End Sub
 
-    Private Sub lbl_jpy_jpy_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lbl_jpy_jpy_MouseLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lbl_jpy_jpy.MouseLeave
         Me.Cursor = Cursors.Default
     End Sub
 End Class

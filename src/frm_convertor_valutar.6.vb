@@ -9,7 +9,7 @@ Partial Public Class frm_convertor_valutar
     Dim a As Integer
 
     'JPY
-    Private Sub lbl_jpy_MouseClick(sender As System.Object, e As System.Windows.Forms.MouseEventArgs)
+    Private Sub lbl_jpy_MouseClick(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles lbl_jpy.MouseClick
         ' Code and rate are set before calculare() so the recalculation works from the newly
         ' picked pair. Every currency handler below keeps this same order.
         txt_moneda.Text = "JPY"
@@ -17,42 +17,42 @@ Partial Public Class frm_convertor_valutar
         calculare()
     End Sub
 
-    Private Sub lbl_jpy_MouseEnter(sender As Object, e As System.EventArgs)
+    Private Sub lbl_jpy_MouseEnter(sender As Object, e As System.EventArgs) Handles lbl_jpy.MouseEnter
         ' The cursor is set on the whole form, not on the label. MouseLeave must put it back to
         ' Default, or the hand cursor stays over the entire window.
         Me.Cursor = Cursors.Hand
     End Sub
 
-    Private Sub lbl_jpy_MouseLeave(sender As Object, e As System.EventArgs)
+    Private Sub lbl_jpy_MouseLeave(sender As Object, e As System.EventArgs) Handles lbl_jpy.MouseLeave
         Me.Cursor = Cursors.Default
     End Sub
 
     'MDL
-    Private Sub lbl_mdl_mdl_MouseClick(sender As System.Object, e As System.Windows.Forms.MouseEventArgs)
+    Private Sub lbl_mdl_mdl_MouseClick(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles lbl_mdl_mdl.MouseClick
         txt_moneda.Text = "MDL"
         lbl_valoare_valuta.Text = lbl_mdl.Text
         calculare()
     End Sub
 
-    Private Sub lbl_mdl_mdl_MouseEnter(sender As Object, e As System.EventArgs)
+    Private Sub lbl_mdl_mdl_MouseEnter(sender As Object, e As System.EventArgs) Handles lbl_mdl_mdl.MouseEnter
         Me.Cursor = Cursors.Hand
     End Sub
 
-    Private Sub lbl_mdl_mdl_MouseLeave(sender As Object, e As System.EventArgs)
+    Private Sub lbl_mdl_mdl_MouseLeave(sender As Object, e As System.EventArgs) Handles lbl_mdl_mdl.MouseLeave
         Me.Cursor = Cursors.Default
     End Sub
 
-    Private Sub lbl_mdl_MouseClick(sender As System.Object, e As System.Windows.Forms.MouseEventArgs)
+    Private Sub lbl_mdl_MouseClick(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles lbl_mdl.MouseClick
         txt_moneda.Text = "MDL"
         lbl_valoare_valuta.Text = lbl_mdl.Text
         calculare()
     End Sub
 
-    Private Sub lbl_mdl_MouseEnter(sender As Object, e As System.EventArgs)
+    Private Sub lbl_mdl_MouseEnter(sender As Object, e As System.EventArgs) Handles lbl_mdl.MouseEnter
         Me.Cursor = Cursors.Hand
     End Sub
 
-    Private Sub lbl_mdl_MouseLeave(sender As Object, e As System.EventArgs)
+    Private Sub lbl_mdl_MouseLeave(sender As Object, e As System.EventArgs) Handles lbl_mdl.MouseLeave
         Me.Cursor = Cursors.Default
     End Sub
 
@@ -73,17 +73,17 @@ Partial Public Class frm_convertor_valutar
         Me.Cursor = Cursors.Default
     End Sub
 
-    Private Sub lbl_nok_MouseClick(sender As System.Object, e As System.Windows.Forms.MouseEventArgs)
+    Private Sub lbl_nok_MouseClick(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles lbl_nok.MouseClick
         txt_moneda.Text = "NOK"
         lbl_valoare_valuta.Text = lbl_nok.Text
         calculare()
     End Sub
 
-    Private Sub lbl_nok_MouseEnter(sender As Object, e As System.EventArgs)
+    Private Sub lbl_nok_MouseEnter(sender As Object, e As System.EventArgs) Handles lbl_nok.MouseEnter
         Me.Cursor = Cursors.Hand
     End Sub
 
-    Private Sub lbl_nok_MouseLeave(sender As Object, e As System.EventArgs)
+    Private Sub lbl_nok_MouseLeave(sender As Object, e As System.EventArgs) Handles lbl_nok.MouseLeave
         Me.Cursor = Cursors.Default
     End Sub
 
@@ -204,31 +204,31 @@ Partial Public Class frm_convertor_valutar
     End Sub
 
     'USD
-    Private Sub lbl_usd_usd_MouseClick(sender As System.Object, e As System.Windows.Forms.MouseEventArgs)
+    Private Sub lbl_usd_usd_MouseClick(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles lbl_usd_usd.MouseClick
         txt_moneda.Text = "USD"
         lbl_valoare_valuta.Text = lbl_usd.Text
         calculare()
     End Sub
 
-    Private Sub lbl_usd_usd_MouseEnter(sender As Object, e As System.EventArgs)
+    Private Sub lbl_usd_usd_MouseEnter(sender As Object, e As System.EventArgs) Handles lbl_usd_usd.MouseEnter
         Me.Cursor = Cursors.Hand
     End Sub
 
-    Private Sub lbl_usd_usd_MouseLeave(sender As Object, e As System.EventArgs)
+    Private Sub lbl_usd_usd_MouseLeave(sender As Object, e As System.EventArgs) Handles lbl_usd_usd.MouseLeave
         Me.Cursor = Cursors.Default
     End Sub
 
-    Private Sub lbl_usd_MouseClick(sender As System.Object, e As System.Windows.Forms.MouseEventArgs)
+    Private Sub lbl_usd_MouseClick(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles lbl_usd.MouseClick
         txt_moneda.Text = "USD"
         lbl_valoare_valuta.Text = lbl_usd.Text
         calculare()
     End Sub
 
-    Private Sub lbl_usd_MouseEnter(sender As Object, e As System.EventArgs)
+    Private Sub lbl_usd_MouseEnter(sender As Object, e As System.EventArgs) Handles lbl_usd.MouseEnter
         Me.Cursor = Cursors.Hand
     End Sub
 
-    Private Sub lbl_usd_MouseLeave(sender As Object, e As System.EventArgs)
+    Private Sub lbl_usd_MouseLeave(sender As Object, e As System.EventArgs) Handles lbl_usd.MouseLeave
         Me.Cursor = Cursors.Default
     End Sub
 
