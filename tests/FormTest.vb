@@ -1,0 +1,76 @@
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' What every test shares: default settings, a main window made and shown as the program makes it
+''' (served by the stand-ins that the test command starts), and no window left behind.
+''' </summary>
+Public MustInherit Class FormTest
+    Implements IDisposable
+
+    Friend ReadOnly Settings As CV.My.MySettings = CV.My.MySettings.Default
+    Friend ReadOnly Forms As CV.My.MyProject.MyForms = CV.My.MyProject.Forms
+    Protected Shared ReadOnly Archive As String = Path.Combine(Environment.GetEnvironmentVariable("CV_WEB"), "www.bnro.ro", "files", "xml")
+
+    Protected Sub New()
+        Settings.Reset()
+    End Sub
+
+    Protected Function Start() As CV.frm_convertor_valutar
+        Forms.frm_convertor_valutar.Show()
+        Return Forms.frm_convertor_valutar
+    End Function
+
+    ''' <summary>Raises a control's event as the user's action does, through its protected On... method.</summary>
+    Protected Shared Sub Raise(ByVal target As Object, ByVal method As String, ByVal args As EventArgs)
+        target.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, New Object() {args})
+    End Sub
+
+    Protected Shared Sub Click(ByVal label As Control)
+        Raise(label, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0))
+    End Sub
+
+    ''' <summary>Runs the action and closes the message box it opens; returns that box's title.</summary>
+    Protected Shared Function CloseMessageBox(ByVal action As Action) As String
+        Dim title As String = Nothing
+        Using timer As New Timer With {.Interval = 100}
+            AddHandler timer.Tick, Sub()
+                                       For Each box As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) f.Modal).ToList()
+                                           title = box.Text
+                                           box.Close()
+                                       Next
+                                   End Sub
+            timer.Start()
+            action()
+        End Using
+        Return title
+    End Function
+
+    ''' <summary>Sets one rate in the served archive file of a day (restored by the caller's Using).</summary>
+    Protected Shared Function ServeRate(ByVal day As String, ByVal currency As String, ByVal rate As String) As IDisposable
+        Dim file As String = Path.Combine(Archive, "curs_" & day & ".xml")
+        Return New ServedFile(file, System.Text.RegularExpressions.Regex.Replace(IO.File.ReadAllText(file), "(currency=""" & currency & """[^>]*>)[^<]*", "${1}" & rate))
+    End Function
+
+    Private Class ServedFile
+        Implements IDisposable
+        Private ReadOnly file, original As String
+        Public Sub New(ByVal file As String, ByVal content As String)
+            Me.file = file
+            original = IO.File.ReadAllText(file)
+            IO.File.WriteAllText(file, content)
+        End Sub
+        Public Sub Dispose() Implements IDisposable.Dispose
+            IO.File.WriteAllText(file, original)
+        End Sub
+    End Class
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Forms.frm_convertor_valutar = Nothing
+        Forms.frm_personalizare = Nothing
+        Forms.frm_spune_unui_prieten = Nothing
+        Forms.frm_despre = Nothing
+        Forms.frm_confirmare_versiune = Nothing
+        Forms.frm_indici_tranzactii_forex = Nothing
+    End Sub
+
+End Class
