@@ -688,10 +688,8 @@ Partial Public Class frm_convertor_valutar
                 ' tmr_actualizare.Interval. For example, a 60000 ms interval would make "15" a
                 ' refresh every 15 minutes.
                 If a = 15 Then
-                    ' Assigning a DateTime to the Text property relies on implicit conversion to
-                    ' String, which needs Option Strict Off. The picker is set to the current
-                    ' moment before the fetch runs.
-                    DateTimePicker1.Text = DateTime.Now
+                    ' The picker is set to the current moment before the fetch runs.
+                    DateTimePicker1.Value = DateTime.Now
                     preluare_curs_bnr_actual()
                     ' The reset comes after the fetch, so the next refresh is a full period later.
                     ' With "30", refreshes land on ticks 30, 60, 90 counted from start.
@@ -700,35 +698,35 @@ Partial Public Class frm_convertor_valutar
 
             ElseIf My.Settings.perioada_actualizare = "30" Then
                 If a = 30 Then
-                    DateTimePicker1.Text = DateTime.Now
+                    DateTimePicker1.Value = DateTime.Now
                     preluare_curs_bnr_actual()
                     a = 0
                 End If
 
             ElseIf My.Settings.perioada_actualizare = "60" Then
                 If a = 60 Then
-                    DateTimePicker1.Text = DateTime.Now
+                    DateTimePicker1.Value = DateTime.Now
                     preluare_curs_bnr_actual()
                     a = 0
                 End If
 
             ElseIf My.Settings.perioada_actualizare = "120" Then
                 If a = 120 Then
-                    DateTimePicker1.Text = DateTime.Now
+                    DateTimePicker1.Value = DateTime.Now
                     preluare_curs_bnr_actual()
                     a = 0
                 End If
 
             ElseIf My.Settings.perioada_actualizare = "240" Then
                 If a = 240 Then
-                    DateTimePicker1.Text = DateTime.Now
+                    DateTimePicker1.Value = DateTime.Now
                     preluare_curs_bnr_actual()
                     a = 0
                 End If
 
             ElseIf My.Settings.perioada_actualizare = "480" Then
                 If a = 480 Then
-                    DateTimePicker1.Text = DateTime.Now
+                    DateTimePicker1.Value = DateTime.Now
                     preluare_curs_bnr_actual()
                     a = 0
                 End If
