@@ -14,8 +14,7 @@ Partial Public Class frm_convertor_valutar
     End Sub
 
     Private Sub frm_ecurrency_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' This runs first in Load, so an auto-started window is already hidden while rates and
-        ' settings load behind it.
+        ' This runs first in Load; an auto-started window is hidden as soon as Load ends.
         verificare_pornire_automata()
         afisare_versiune()
         incarcare_limbaj()
@@ -43,8 +42,10 @@ Partial Public Class frm_convertor_valutar
             ' The close is cancelled, so the process keeps running with only the tray icon
             ' visible.
             e.Cancel = True
-            Me.Visible = False
+            ' ShowInTaskbar recreates the window, so it goes first: under Mono a window recreated
+            ' after the hide is shown again.
             Me.ShowInTaskbar = False
+            Me.Visible = False
             NotifyIcon.Visible = True
             ' NotifyIcon.Text allows at most 63 characters in .NET Framework and throws
             ' ArgumentException beyond that. The tooltip shows the result box as it is at this
@@ -81,12 +82,14 @@ Partial Public Class frm_convertor_valutar
 
 #Region "Verificare Pornire Automata"
     ''' <summary>
-    ''' Closing here runs FormClosing, which cancels the close and hides the form to the tray. With
-    ''' auto-start set to "1", the app therefore starts hidden, and the rest of Load still runs.
+    ''' Closing runs FormClosing, which cancels the close and hides the form to the tray. With
+    ''' auto-start set to "1", the app therefore starts hidden, and the rest of Load still runs. The
+    ''' close is posted to run when Load ends: under Mono, FormClosing's ShowInTaskbar change hangs
+    ''' while the window is still being created.
     ''' </summary>
     Private Sub verificare_pornire_automata()
         If My.Settings.pornire_automata = "1" Then
-            Me.Close()
+            Me.BeginInvoke(New MethodInvoker(AddressOf Me.Close))
         Else
             Exit Sub
         End If
