@@ -34,8 +34,9 @@ Module Servers
         Do While reader.ReadLine() <> String.Empty
         Loop
         Dim file As String = Path.Combine(folder, url.Host, url.AbsolutePath.TrimStart("/"c))
-        Dim body() As Byte = If(IO.File.Exists(file), IO.File.ReadAllBytes(file), New Byte() {})
-        Dim status As String = If(IO.File.Exists(file), "200 OK", "404 Not Found")
+        Dim found As Boolean = IO.File.Exists(file)
+        Dim body() As Byte = If(found, IO.File.ReadAllBytes(file), New Byte() {})
+        Dim status As String = If(found, "200 OK", "404 Not Found")
         Dim head() As Byte = Text.Encoding.ASCII.GetBytes("HTTP/1.1 " & status & vbCrLf & "Content-Length: " & body.Length & vbCrLf & "Connection: close" & vbCrLf & vbCrLf)
         stream.Write(head, 0, head.Length)
         stream.Write(body, 0, body.Length)
