@@ -12,7 +12,11 @@ Public MustInherit Class FormTest
     Protected Shared ReadOnly Archive As String = Path.Combine(Environment.GetEnvironmentVariable("CV_WEB"), "www.bnro.ro", "files", "xml")
 
     Protected Sub New()
-        Settings.Reset()
+        ' Mono's Settings.Reset keeps what an earlier run saved, so each default is set and saved.
+        For Each setting As Configuration.SettingsProperty In Settings.Properties
+            Settings(setting.Name) = Convert.ChangeType(setting.DefaultValue, setting.PropertyType)
+        Next
+        Settings.Save()
     End Sub
 
     Protected Function Start() As CV.frm_convertor_valutar
