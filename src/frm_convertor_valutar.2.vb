@@ -28,6 +28,38 @@ Partial Public Class frm_convertor_valutar
         obtinere_numar_rulari_aplicatie()
     End Sub
 
+    ' Set when the window is first created, so that Load runs once per window.
+    Private fereastra_creata As Boolean
+
+    ''' <summary>
+    ''' Under Mono a change of ShowInTaskbar recreates the window and then creates the form again,
+    ''' which would raise Load once more. As on Windows, Load runs once per window.
+    ''' </summary>
+    Protected Overrides Sub OnCreateControl()
+        If Not fereastra_creata Then
+            fereastra_creata = True
+            MyBase.OnCreateControl()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' ShowInTaskbar's change ends here, after the recreation, which under Mono leaves the
+    ''' recreated children stacked in reverse (the rates group's lines over its labels). As on
+    ''' Windows, they are stacked in their order again.
+    ''' </summary>
+    Protected Overrides Sub OnStyleChanged(ByVal e As EventArgs)
+        MyBase.OnStyleChanged(e)
+        restivuire_controale(Me)
+    End Sub
+
+    ''' <summary>Stacks the container's children as its Controls order them, the first on top.</summary>
+    Private Shared Sub restivuire_controale(ByVal container As Control)
+        For Each control As Control In container.Controls.Cast(Of Control)().Reverse().ToList()
+            control.BringToFront()
+            restivuire_controale(control)
+        Next
+    End Sub
+
 #Region "Inchidere Application"
     Private Sub frm_convertor_valutar_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' End exits at once during a Windows shutdown. Otherwise the close would be cancelled
