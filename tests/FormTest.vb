@@ -33,6 +33,21 @@ Public MustInherit Class FormTest
         Raise(label, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0))
     End Sub
 
+    ''' <summary>Whether the screen shows the label's green text where the label stands, once the windows are painted.</summary>
+    Protected Shared Function ShownOnScreen(ByVal label As Label) As Boolean
+        For i = 1 To 20
+            Application.DoEvents()
+            Threading.Thread.Sleep(25)
+        Next
+        Dim area = label.RectangleToScreen(label.ClientRectangle)
+        Using shot As New Bitmap(area.Width, area.Height)
+            Using screen = Graphics.FromImage(shot)
+                screen.CopyFromScreen(area.Location, Point.Empty, area.Size)
+            End Using
+            Return Enumerable.Range(0, area.Width * area.Height).Select(Function(i) shot.GetPixel(i Mod area.Width, i \ area.Width)).Any(Function(c) c.G > c.R + 40 AndAlso c.G > c.B)
+        End Using
+    End Function
+
     ''' <summary>Runs the action and closes the message box it opens; returns that box's title.</summary>
     Protected Shared Function CloseMessageBox(ByVal action As Action) As String
         Dim title As String = Nothing

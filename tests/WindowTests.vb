@@ -2,8 +2,9 @@ Public Class WindowTests
     Inherits FormTest
 
     <Fact>
-    Public Sub ExitAndEscape_HideToTheTray_AndShowBringsItBack()
+    Public Sub ExitAndEscape_HideToTheTray_AndShowBringsItBack_WithoutLoadingAgain()
         Dim main = Start()
+        Dim runs = Settings.numar_rulari
         main.btn_iesire.PerformClick()
         Assert.False(main.Visible)
         Assert.True(main.NotifyIcon.Visible)
@@ -12,14 +13,16 @@ Public Class WindowTests
         main.ntsm_afisare.PerformClick()
         Assert.True(main.Visible)
         Assert.False(main.NotifyIcon.Visible)
+        Assert.True(ShownOnScreen(main.lbl_usd))
 
         Raise(main, "OnKeyUp", New KeyEventArgs(Keys.Escape))
         Assert.False(main.Visible)
         Assert.True(main.NotifyIcon.Visible)
+        Assert.Equal(runs, Settings.numar_rulari)
     End Sub
 
     <Fact>
-    Public Sub AutoStart_StartsHiddenInTheTray_WithTheRatesLoaded()
+    Public Sub AutoStart_StartsHiddenInTheTray_WithTheRatesLoaded_AndShowBringsItBack()
         Settings.pornire_automata = "1"
         Dim main = Start()
         Application.DoEvents()
@@ -27,6 +30,12 @@ Public Class WindowTests
         Assert.False(main.Visible)
         Assert.True(main.NotifyIcon.Visible)
         Assert.Equal("5.0915", main.lbl_eur.Text)
+
+        Dim runs = Settings.numar_rulari
+        main.ntsm_afisare.PerformClick()
+        Application.DoEvents()
+        Assert.True(main.Visible)
+        Assert.Equal(runs, Settings.numar_rulari)
     End Sub
 
     <Fact>
