@@ -43,9 +43,10 @@ Partial Public Class frm_convertor_valutar
     End Sub
 
     ''' <summary>
-    ''' ShowInTaskbar's change ends here, after the recreation, which under Mono leaves the
-    ''' recreated children stacked in reverse (the rates group's lines over its labels). As on
-    ''' Windows, they are stacked in their order again.
+    ''' Raised when the window's styles are applied: as each handle is created, and last in a
+    ''' ShowInTaskbar change, after the recreation, which under Mono leaves the recreated children
+    ''' stacked in reverse (the rates group's lines over its labels). As on Windows, they are
+    ''' stacked in their order again.
     ''' </summary>
     Protected Overrides Sub OnStyleChanged(ByVal e As EventArgs)
         MyBase.OnStyleChanged(e)
