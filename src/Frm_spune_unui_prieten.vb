@@ -45,18 +45,20 @@ Public Class frm_spune_unui_prieten
     End Sub
 
     Private Sub expediere_mesaj()
-        Dim message As New MailMessage(txt_numele_dumneavoastra.Text + "<" + txt_adresa_dumneavoastra_de_email.Text + ">", txt_adresa_de_email_a_prietenului.Text)
+        Dim message As MailMessage
         Dim client As SmtpClient
 
         Try
+            ' A malformed address throws here, inside the Try, so it is shown like any other failure.
+            message = New MailMessage(txt_numele_dumneavoastra.Text + "<" + txt_adresa_dumneavoastra_de_email.Text + ">", txt_adresa_de_email_a_prietenului.Text)
             Cursor = Cursors.WaitCursor
 
             message.Subject = "Salut " + txt_numele_prietenului.Text + " - Convertorul Valutar"
             message.IsBodyHtml = True
             message.Bcc.Add("infoaplicatie@weldator.ro")
             ' The friend's name and the message are HTML-encoded because the body is sent as HTML,
-            ' so markup the user types shows as text.
-            message.Body = String.Format("<font face='Microsoft Sans Serif'><h1>Salut " + System.Net.WebUtility.HtmlEncode(txt_numele_prietenului.Text) + "</h1><p>" + System.Net.WebUtility.HtmlEncode(txt_mesaj.Text) + ".</p><br><br>Mesaj expediat cu ajutorul Convertorului Valutar disponibil la <a href='http://www.weldator.ro'>www.weldator.ro</a></font>")
+            ' so markup the user types shows as text. They are format arguments, so braces in them stay text.
+            message.Body = String.Format("<font face='Microsoft Sans Serif'><h1>Salut {0}</h1><p>{1}.</p><br><br>Mesaj expediat cu ajutorul Convertorului Valutar disponibil la <a href='http://www.weldator.ro'>www.weldator.ro</a></font>", System.Net.WebUtility.HtmlEncode(txt_numele_prietenului.Text), System.Net.WebUtility.HtmlEncode(txt_mesaj.Text))
             message.Priority = MailPriority.High
 
             client = New SmtpClient(My.Settings.server_smtp)
@@ -74,6 +76,9 @@ Public Class frm_spune_unui_prieten
         Catch ex As Exception
             Cursor = Cursors.Default
             MessageBox.Show(ex.Message)
+        Finally
+            If client IsNot Nothing Then client.Dispose()
+            If message IsNot Nothing Then message.Dispose()
         End Try
 
     End Sub

@@ -155,8 +155,12 @@ Public Class WindowTests
         window.txt_numele_prietenului.Text = "Ion"
         Assert.StartsWith("Salut Ion, ", window.txt_mesaj.Text)
         Assert.Contains("sunt Ana si iti trimit", window.txt_mesaj.Text)
-        window.txt_adresa_de_email_a_prietenului.Text = "ion@example.com"
         Settings("server_smtp") = "127.0.0.1"
+        window.txt_adresa_de_email_a_prietenului.Text = "ion"
+        Assert.Equal("", CloseMessageBox(AddressOf window.btn_trimite.PerformClick))
+        Assert.Empty(Directory.GetFiles(Environment.GetEnvironmentVariable("CV_MAIL")))
+
+        window.txt_adresa_de_email_a_prietenului.Text = "ion@example.com"
 
         Assert.Equal("Mesaj", CloseMessageBox(AddressOf window.btn_trimite.PerformClick))
         Dim mail = IO.File.ReadAllText(Directory.GetFiles(Environment.GetEnvironmentVariable("CV_MAIL")).Single())
