@@ -80,10 +80,10 @@ Partial Public Class frm_convertor_valutar
             Me.ShowInTaskbar = False
             Me.Visible = False
             NotifyIcon.Visible = True
-            ' NotifyIcon.Text allows at most 63 characters in .NET Framework and throws
-            ' ArgumentException beyond that. The tooltip shows the result box as it is at this
-            ' moment.
-            NotifyIcon.Text = "Convertorul Valutar" & vbCrLf & wnd_not_value & ": " & txt_valoare_rezultata.Text
+            ' NotifyIcon.Text allows at most 63 characters and throws ArgumentException beyond
+            ' that, so a longer text is cut there. The tooltip shows the result box as it is at
+            ' this moment.
+            NotifyIcon.Text = Strings.Left("Convertorul Valutar" & vbCrLf & wnd_not_value & ": " & txt_valoare_rezultata.Text, 63)
         End If
     End Sub
 

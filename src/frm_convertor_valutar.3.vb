@@ -158,9 +158,8 @@ Partial Public Class frm_convertor_valutar
                         wnd_not_value = reader.ReadLine.Trim
                         ' The tray tooltip takes the converted value as it stands when the
                         ' language loads; it is not refreshed here. NotifyIcon.Text allows at most
-                        ' 63 characters. A longer result throws, which stops loading all keys that
-                        ' follow.
-                        NotifyIcon.Text = "Convertorul Valutar" + vbCrLf + wnd_not_value + ": " + txt_valoare_rezultata.Text
+                        ' 63 characters, so a longer text is cut there.
+                        NotifyIcon.Text = Strings.Left("Convertorul Valutar" + vbCrLf + wnd_not_value + ": " + txt_valoare_rezultata.Text, 63)
                     ElseIf directie = "[WND_CMZ_CUSTOMIZE]" Then
                         wnd_cmz_customize = reader.ReadLine.Trim
                         frm_personalizare.lbl_header_personalizare.Text = wnd_cmz_customize

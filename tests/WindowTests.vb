@@ -22,6 +22,21 @@ Public Class WindowTests
     End Sub
 
     <Fact>
+    Public Sub TrayTooltipLongerThan63Characters_IsCut_AtExitAndLanguageLoad()
+        Dim main = Start()
+        Click(main.lbl_eur)
+        main.txt_valoare_moneda.Text = "10000000000000000000000000000"
+        Settings.limbaj = "ro"
+        main.incarcare_limbaj()
+        Assert.Equal("personalizare", Forms.frm_personalizare.lbl_header_personalizare.Text)
+
+        main.txt_valoare_moneda.Text = "15000000000000000000000000000"
+        main.btn_iesire.PerformClick()
+        Assert.False(main.Visible)
+        Assert.Equal("Convertorul Valutar" & vbCrLf & "Valoare: 76372500000000000000000000000.000", main.NotifyIcon.Text)
+    End Sub
+
+    <Fact>
     Public Sub AutoStart_StartsHiddenInTheTray_WithTheRatesLoaded_AndShowBringsItBack()
         Settings.pornire_automata = "1"
         Dim main = Start()
