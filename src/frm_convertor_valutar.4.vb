@@ -45,15 +45,15 @@ Partial Public Class frm_convertor_valutar
             Dim datafilename As DateTime = DateTime.Now
             Dim datapicker As DateTime = DateTimePicker1.Value
 
-            ' DateTime.Now and the picker value both carry a time of day. An earlier value loads
-            ' the archive file for that date, a later one is pulled back to yesterday, and only
-            ' exact equality selects the current-day feed. Month and day are not zero-padded, so
-            ' the seventh of March in 2013 gives curs_2013_3_7.xml.
-            If datafilename > datapicker Then
+            ' DateTime.Now and the picker value both carry a time of day, so only their dates are
+            ' compared. An earlier day loads the archive file for that date, a later one is pulled
+            ' back to yesterday, and today selects the current-day feed. Month and day are not
+            ' zero-padded, so the seventh of March in 2013 gives curs_2013_3_7.xml.
+            If datafilename.Date > datapicker.Date Then
                 url_bnr = "http://www.bnro.ro/files/xml/curs_" & DateTimePicker1.Value.Year.ToString & "_" & DateTimePicker1.Value.Month.ToString & "_" & DateTimePicker1.Value.Day.ToString & ".xml"
-            ElseIf datafilename < datapicker Then
+            ElseIf datafilename.Date < datapicker.Date Then
                 DateTimePicker1.Value = datafilename.AddDays(-1)
-            ElseIf datafilename = datapicker Then
+            ElseIf datafilename.Date = datapicker.Date Then
                 url_bnr = "http://www.bnr.ro/nbrfxrates.xml"
             End If
 

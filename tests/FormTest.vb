@@ -9,7 +9,7 @@ Public MustInherit Class FormTest
 
     Friend ReadOnly Settings As CV.My.MySettings = CV.My.MySettings.Default
     Friend ReadOnly Forms As CV.My.MyProject.MyForms = CV.My.MyProject.Forms
-    Protected Shared ReadOnly Archive As String = Path.Combine(Environment.GetEnvironmentVariable("CV_WEB"), "www.bnro.ro", "files", "xml")
+    Protected Shared ReadOnly Feed As String = Path.Combine(Environment.GetEnvironmentVariable("CV_WEB"), "www.bnr.ro", "nbrfxrates.xml")
 
     Protected Sub New()
         ' Mono's Settings.Reset keeps what an earlier run saved, so each default is set and saved.
@@ -64,10 +64,9 @@ Public MustInherit Class FormTest
         Return title
     End Function
 
-    ''' <summary>Sets one rate in the served archive file of a day (restored by the caller's Using).</summary>
-    Protected Shared Function ServeRate(ByVal day As String, ByVal currency As String, ByVal rate As String) As IDisposable
-        Dim file As String = Path.Combine(Archive, "curs_" & day & ".xml")
-        Return New ServedFile(file, System.Text.RegularExpressions.Regex.Replace(IO.File.ReadAllText(file), "(currency=""" & currency & """[^>]*>)[^<]*", "${1}" & rate))
+    ''' <summary>Sets one rate in the served current-day feed (restored by the caller's Using).</summary>
+    Protected Shared Function ServeRate(ByVal currency As String, ByVal rate As String) As IDisposable
+        Return New ServedFile(Feed, System.Text.RegularExpressions.Regex.Replace(IO.File.ReadAllText(Feed), "(currency=""" & currency & """[^>]*>)[^<]*", "${1}" & rate))
     End Function
 
     Private Class ServedFile

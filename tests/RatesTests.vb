@@ -25,9 +25,9 @@ Public Class RatesTests
     End Sub
 
     <Fact>
-    Public Sub RefreshNow_ReloadsTheServedRates()
+    Public Sub RefreshNow_ReloadsTodaysRatesFromTheCurrentDayFeed()
         Dim main = Start()
-        Using ServeRate("2026_12_15", "EUR", "6.1234")
+        Using ServeRate("EUR", "6.1234")
             main.actualizare_curs_tsmi.PerformClick()
         End Using
 
@@ -39,7 +39,7 @@ Public Class RatesTests
         Settings.actualizare_automata = "1"
         Settings.perioada_actualizare = "15"
         Dim main = Start()
-        Using ServeRate("2026_12_15", "EUR", "6.1234")
+        Using ServeRate("EUR", "6.1234")
             For tick = 1 To 14
                 Raise(main.tmr_actualizare, "OnTick", EventArgs.Empty)
             Next

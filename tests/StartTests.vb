@@ -8,7 +8,7 @@ Public Class StartTests
         Assert.Equal("5.0915", main.lbl_eur.Text)
         Assert.Equal("2.9050", main.lbl_jpy.Text)
         Assert.Equal("590.1230", main.lbl_xau.Text)
-        Assert.Equal(New Date(2026, 12, 15), main.DateTimePicker1.Value.Date)
+        Assert.Equal(Date.Today, main.DateTimePicker1.Value.Date)
         Assert.StartsWith("Rates updated on " & Date.Now.ToString("d"), main.tls_actualizare_curs.Text)
         Assert.Equal("Currency Converter - Version 1.0", main.tls_convertor_valutar.Text)
         Assert.EndsWith("2005 - " & Date.Now.Year, main.tls_copyright.Text)
