@@ -3,8 +3,7 @@ Partial Public Class frm_convertor_valutar
 
     ''' <summary>
     ''' Tick counter for tmr_actualizare_Tick. It rises by one on every tick and goes back to 0 only
-    ''' right after an automatic refresh. A refresh fires only when it equals the chosen period
-    ''' exactly.
+    ''' right after an automatic refresh. A refresh fires once it reaches the chosen period.
     ''' </summary>
     Dim a As Integer
 
@@ -684,10 +683,11 @@ Partial Public Class frm_convertor_valutar
 
             ElseIf My.Settings.perioada_actualizare = "15" Then
                 ' Periods are counted in ticks, not in time: with "15" the refresh runs on the
-                ' 15th tick after the last one. The real interval is that count times
+                ' 15th tick after the last one, or on the next tick when a shorter period is chosen
+                ' after more ticks than that have passed. The real interval is that count times
                 ' tmr_actualizare.Interval. For example, a 60000 ms interval would make "15" a
                 ' refresh every 15 minutes.
-                If a = 15 Then
+                If a >= 15 Then
                     ' The picker is set to the current moment before the fetch runs.
                     DateTimePicker1.Value = DateTime.Now
                     preluare_curs_bnr_actual()
@@ -697,35 +697,35 @@ Partial Public Class frm_convertor_valutar
                 End If
 
             ElseIf My.Settings.perioada_actualizare = "30" Then
-                If a = 30 Then
+                If a >= 30 Then
                     DateTimePicker1.Value = DateTime.Now
                     preluare_curs_bnr_actual()
                     a = 0
                 End If
 
             ElseIf My.Settings.perioada_actualizare = "60" Then
-                If a = 60 Then
+                If a >= 60 Then
                     DateTimePicker1.Value = DateTime.Now
                     preluare_curs_bnr_actual()
                     a = 0
                 End If
 
             ElseIf My.Settings.perioada_actualizare = "120" Then
-                If a = 120 Then
+                If a >= 120 Then
                     DateTimePicker1.Value = DateTime.Now
                     preluare_curs_bnr_actual()
                     a = 0
                 End If
 
             ElseIf My.Settings.perioada_actualizare = "240" Then
-                If a = 240 Then
+                If a >= 240 Then
                     DateTimePicker1.Value = DateTime.Now
                     preluare_curs_bnr_actual()
                     a = 0
                 End If
 
             ElseIf My.Settings.perioada_actualizare = "480" Then
-                If a = 480 Then
+                If a >= 480 Then
                     DateTimePicker1.Value = DateTime.Now
                     preluare_curs_bnr_actual()
                     a = 0

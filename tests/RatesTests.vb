@@ -49,6 +49,17 @@ Public Class RatesTests
 
         Assert.Equal("6.1234", main.lbl_eur.Text)
         Assert.True(main.tmr_actualizare.Enabled)
+
+        ' A shorter period chosen after more ticks than it counts refreshes on the next tick.
+        Settings.perioada_actualizare = "30"
+        Using ServeRate("EUR", "7.1234")
+            For tick = 1 To 20
+                Raise(main.tmr_actualizare, "OnTick", EventArgs.Empty)
+            Next
+            Settings.perioada_actualizare = "15"
+            Raise(main.tmr_actualizare, "OnTick", EventArgs.Empty)
+        End Using
+        Assert.Equal("7.1234", main.lbl_eur.Text)
     End Sub
 
     <Fact>
