@@ -69,8 +69,8 @@ Partial Public Class frm_convertor_valutar
                         wnd_cov_mnu_about = reader.ReadLine.Trim
                         despre_tsmi.Text = wnd_cov_mnu_about
                     ElseIf directie = "[WND_COV_MNU_UPDATE_APP]" Then
-                        wnd_cov_mnu_about = reader.ReadLine.Trim
-                        verificare_versiune_tsmi.Text = wnd_cov_mnu_about
+                        wnd_cov_mnu_update_app = reader.ReadLine.Trim
+                        verificare_versiune_tsmi.Text = wnd_cov_mnu_update_app
                     ElseIf directie = "[WND_COV_MNU_SEND_FEEDBACK]" Then
                         wnd_cov_mnu_send_feedback = reader.ReadLine.Trim
                         propune_imbunatatire_tsmi.Text = wnd_cov_mnu_send_feedback

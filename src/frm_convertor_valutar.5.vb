@@ -339,19 +339,19 @@ Partial Public Class frm_convertor_valutar
         ' The weekend call itself never loads anything.
         If DateTimePicker1.Value.DayOfWeek = DayOfWeek.Saturday Then
             'pentru a afisa mesaj doar o singura data
-            If Me.Visible = True AndAlso Me.Focused = True Then
+            If Me.Visible = True AndAlso DateTimePicker1.Focused = True Then
                 MessageBox.Show("In zilele de weekend BNR foloseste cursul valutar din ziua de Vineri.", "WeekEnd", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 ' This assignment re-enters the handler with a weekday. The message is shown
                 ' before the change, so the nested call has no weekend left to warn about. When
-                ' the form is hidden or unfocused, as while the date is set during startup, only
-                ' the date is moved and no message appears.
+                ' the form is hidden or the picker does not hold the focus, as while the date is
+                ' set during startup, only the date is moved and no message appears.
                 DateTimePicker1.Value = DateTimePicker1.Value.AddDays(-1)
             Else
                 DateTimePicker1.Value = DateTimePicker1.Value.AddDays(-1)
             End If
         ElseIf DateTimePicker1.Value.DayOfWeek = DayOfWeek.Sunday Then
             'pentru a afisa mesaj doar o singura data
-            If Me.Visible = True AndAlso Me.Focused = True Then
+            If Me.Visible = True AndAlso DateTimePicker1.Focused = True Then
                 MessageBox.Show("In zilele de weekend BNR foloseste cursul valutar din ziua de Vineri.", "WeekEnd", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 DateTimePicker1.Value = DateTimePicker1.Value.AddDays(-2)
             Else

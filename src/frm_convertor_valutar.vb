@@ -138,6 +138,7 @@ Partial Public Class frm_convertor_valutar
     Public Shared wnd_cov_mnu_update_currency As String                 'Retine textul utilizat in fereastra convertor valutar, meniul Actualizare curs
     Public Shared wnd_cov_mnu_help As String                            'Retine textul utilizat in fereastra convertor valutar, meniul Ajutor
     Public Shared wnd_cov_mnu_about As String                           'Retine textul utilizat in fereastra convertor valutar, meniul Despre
+    Public Shared wnd_cov_mnu_update_app As String                      'Retine textul utilizat in fereastra convertor valutar, meniul Verificare versiune
     Public Shared wnd_cov_mnu_send_feedback As String                   'Retine textul utilizat in fereastra convertor valutar, meniul Trimite propunere
     Public Shared wnd_cov_mnu_report_an_error As String                'Retine textul utilizat in fereastra convertor valutar, meniul Raporteaza eroare
     ''' <summary>
