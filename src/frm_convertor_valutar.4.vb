@@ -492,31 +492,30 @@ Partial Public Class frm_convertor_valutar
 
             versiunea_curenta = versiune_curenta
             versiunea_online = pointer_fisier.ReadLine
+            ' Closed before the line is parsed, so a parse failure leaves no file open.
+            pointer_fisier.Close()
 
-            ' Versions are compared as integers after removing the dots, so the digit count
-            ' decides. "1.2.10" becomes 1210, which is greater than 130 from "1.3.0". A line that
-            ' is empty, missing or not numeric throws and lands in the Catch.
-            Dim versiunea_curenta_afisare As String = versiunea_curenta.Replace(".", "")
-            Dim versiunea_online_afisare As String = versiunea_online.Replace(".", "")
+            ' Versions are compared part by part, so "1.2.10" is newer than "1.2.9" and older than
+            ' "1.3.0". A line that is empty, missing or not a version throws and lands in the Catch.
+            Dim versiunea_curenta_afisare As Version = New Version(versiunea_curenta)
+            Dim versiunea_online_afisare As Version = New Version(versiunea_online)
 
-            If CInt(versiunea_curenta_afisare) < CInt(versiunea_online_afisare) Then
+            If versiunea_curenta_afisare < versiunea_online_afisare Then
                 ActualizareDisponibila = True
             End If
 
-            If CInt(versiunea_curenta_afisare) = CInt(versiunea_online_afisare) Then
+            If versiunea_curenta_afisare = versiunea_online_afisare Then
                 If Me.Visible = True Then
                     MessageBox.Show(wnd_nvs_new_version_latest_version, "Convertor Valutar", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     ActualizareDisponibila = False
                 Else
-                    MessageBox.Show("", "", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    MessageBox.Show(wnd_nvs_new_version_latest_version, "Convertor Valutar", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 End If
             End If
 
-            If CInt(versiunea_curenta_afisare) > CInt(versiunea_online_afisare) Then
+            If versiunea_curenta_afisare > versiunea_online_afisare Then
                 ActualizareDisponibila = False
             End If
-
-            pointer_fisier.Close()
 
         Catch ex As Exception
             ' Only failures whose message contains "404" produce a dialog; every other download or
