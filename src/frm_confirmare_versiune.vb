@@ -1,6 +1,6 @@
 Public Class frm_confirmare_versiune
 
-    Private Sub btn_da_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_descarcare.Click
+    Private Sub btn_descarcare_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_descarcare.Click
         Process.Start("http://www.weldator.example/produse/convertor-valutar/")
         ' Any error deleting the marker is ignored so the application still exits; a missing file
         ' raises none.

@@ -314,7 +314,7 @@ Partial Public Class frm_convertor_valutar
         frm_spune_unui_prieten.Show()
     End Sub
 
-    Private Sub NotifyIcon1_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NotifyIcon.DoubleClick
+    Private Sub NotifyIcon_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NotifyIcon.DoubleClick
         'restaureaza fereastra prin dubluclick pe notifyicon
         Me.Visible = True
         ' The window is brought back to the taskbar and the tray icon is hidden, so the program is

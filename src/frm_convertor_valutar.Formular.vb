@@ -13,7 +13,7 @@ Partial Public Class frm_convertor_valutar
         End If
     End Sub
 
-    Private Sub frm_ecurrency_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frm_convertor_valutar_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' This runs first in Load; an auto-started window is hidden as soon as Load ends.
         verificare_pornire_automata()
         afisare_versiune()

@@ -42,18 +42,18 @@ Partial Public Class frm_convertor_valutar
 
             DateTimePicker1.CustomFormat = "dd/MM/yyyy"
 
-            Dim datafilename As DateTime = DateTime.Now
-            Dim datapicker As DateTime = DateTimePicker1.Value
+            Dim data_curenta As DateTime = DateTime.Now
+            Dim data_selectata As DateTime = DateTimePicker1.Value
 
             ' DateTime.Now and the picker value both carry a time of day, so only their dates are
             ' compared. An earlier day loads the archive file for that date, a later one is pulled
             ' back to yesterday, and today selects the current-day feed. Month and day are not
             ' zero-padded, so the seventh of March in 2013 gives curs_2013_3_7.xml.
-            If datafilename.Date > datapicker.Date Then
+            If data_curenta.Date > data_selectata.Date Then
                 url_bnr = "http://www.bnro.ro/files/xml/curs_" & DateTimePicker1.Value.Year.ToString & "_" & DateTimePicker1.Value.Month.ToString & "_" & DateTimePicker1.Value.Day.ToString & ".xml"
-            ElseIf datafilename.Date < datapicker.Date Then
-                DateTimePicker1.Value = datafilename.AddDays(-1)
-            ElseIf datafilename.Date = datapicker.Date Then
+            ElseIf data_curenta.Date < data_selectata.Date Then
+                DateTimePicker1.Value = data_curenta.AddDays(-1)
+            ElseIf data_curenta.Date = data_selectata.Date Then
                 url_bnr = "http://www.bnr.ro/nbrfxrates.xml"
             End If
 
@@ -343,80 +343,80 @@ Partial Public Class frm_convertor_valutar
         Me.lbl_czk.ForeColor = Color.SeaGreen
         Me.lbl_czk_czk.ForeColor = Color.SeaGreen
 
-        Me.lbl_dkk.foreColor = Color.SeaGreen
-        Me.lbl_dkk_dkk.foreColor = Color.SeaGreen
+        Me.lbl_dkk.ForeColor = Color.SeaGreen
+        Me.lbl_dkk_dkk.ForeColor = Color.SeaGreen
 
-        Me.lbl_egp.foreColor = Color.SeaGreen
-        Me.lbl_egp_egp.foreColor = Color.SeaGreen
+        Me.lbl_egp.ForeColor = Color.SeaGreen
+        Me.lbl_egp_egp.ForeColor = Color.SeaGreen
 
-        Me.lbl_eur.foreColor = Color.SeaGreen
-        Me.lbl_eur_eur.foreColor = Color.SeaGreen
+        Me.lbl_eur.ForeColor = Color.SeaGreen
+        Me.lbl_eur_eur.ForeColor = Color.SeaGreen
 
-        Me.lbl_gbp.foreColor = Color.SeaGreen
-        Me.lbl_gbp_gbp.foreColor = Color.SeaGreen
+        Me.lbl_gbp.ForeColor = Color.SeaGreen
+        Me.lbl_gbp_gbp.ForeColor = Color.SeaGreen
 
-        Me.lbl_huf.foreColor = Color.SeaGreen
-        Me.lbl_huf_huf.foreColor = Color.SeaGreen
+        Me.lbl_huf.ForeColor = Color.SeaGreen
+        Me.lbl_huf_huf.ForeColor = Color.SeaGreen
 
-        Me.lbl_jpy.foreColor = Color.SeaGreen
-        Me.lbl_jpy_jpy.foreColor = Color.SeaGreen
+        Me.lbl_jpy.ForeColor = Color.SeaGreen
+        Me.lbl_jpy_jpy.ForeColor = Color.SeaGreen
 
-        Me.lbl_mdl.foreColor = Color.SeaGreen
-        Me.lbl_mdl_mdl.foreColor = Color.SeaGreen
+        Me.lbl_mdl.ForeColor = Color.SeaGreen
+        Me.lbl_mdl_mdl.ForeColor = Color.SeaGreen
 
-        Me.lbl_nok.foreColor = Color.SeaGreen
-        Me.lbl_nok_nok.foreColor = Color.SeaGreen
+        Me.lbl_nok.ForeColor = Color.SeaGreen
+        Me.lbl_nok_nok.ForeColor = Color.SeaGreen
 
-        Me.lbl_pln.foreColor = Color.SeaGreen
-        Me.lbl_pln_pln.foreColor = Color.SeaGreen
+        Me.lbl_pln.ForeColor = Color.SeaGreen
+        Me.lbl_pln_pln.ForeColor = Color.SeaGreen
 
-        Me.lbl_rub.foreColor = Color.SeaGreen
-        Me.lbl_rub_rub.foreColor = Color.SeaGreen
+        Me.lbl_rub.ForeColor = Color.SeaGreen
+        Me.lbl_rub_rub.ForeColor = Color.SeaGreen
 
-        Me.lbl_sek.foreColor = Color.SeaGreen
-        Me.lbl_sek_sek.foreColor = Color.SeaGreen
+        Me.lbl_sek.ForeColor = Color.SeaGreen
+        Me.lbl_sek_sek.ForeColor = Color.SeaGreen
 
-        Me.lbl_try.foreColor = Color.SeaGreen
-        Me.lbl_try_try.foreColor = Color.SeaGreen
+        Me.lbl_try.ForeColor = Color.SeaGreen
+        Me.lbl_try_try.ForeColor = Color.SeaGreen
 
-        Me.lbl_usd.foreColor = Color.SeaGreen
-        Me.lbl_usd_usd.foreColor = Color.SeaGreen
+        Me.lbl_usd.ForeColor = Color.SeaGreen
+        Me.lbl_usd_usd.ForeColor = Color.SeaGreen
 
-        Me.lbl_zar.foreColor = Color.SeaGreen
-        Me.lbl_zar_zar.foreColor = Color.SeaGreen
+        Me.lbl_zar.ForeColor = Color.SeaGreen
+        Me.lbl_zar_zar.ForeColor = Color.SeaGreen
 
-        Me.lbl_brl.foreColor = Color.SeaGreen
-        Me.lbl_brl_brl.foreColor = Color.SeaGreen
+        Me.lbl_brl.ForeColor = Color.SeaGreen
+        Me.lbl_brl_brl.ForeColor = Color.SeaGreen
 
-        Me.lbl_cny.foreColor = Color.SeaGreen
-        Me.lbl_cny_cny.foreColor = Color.SeaGreen
+        Me.lbl_cny.ForeColor = Color.SeaGreen
+        Me.lbl_cny_cny.ForeColor = Color.SeaGreen
 
-        Me.lbl_inr.foreColor = Color.SeaGreen
-        Me.lbl_inr_inr.foreColor = Color.SeaGreen
+        Me.lbl_inr.ForeColor = Color.SeaGreen
+        Me.lbl_inr_inr.ForeColor = Color.SeaGreen
 
-        Me.lbl_krw.foreColor = Color.SeaGreen
-        Me.lbl_krw_krw.foreColor = Color.SeaGreen
+        Me.lbl_krw.ForeColor = Color.SeaGreen
+        Me.lbl_krw_krw.ForeColor = Color.SeaGreen
 
-        Me.lbl_mxn.foreColor = Color.SeaGreen
-        Me.lbl_mxn_mxn.foreColor = Color.SeaGreen
+        Me.lbl_mxn.ForeColor = Color.SeaGreen
+        Me.lbl_mxn_mxn.ForeColor = Color.SeaGreen
 
-        Me.lbl_nzd.foreColor = Color.SeaGreen
-        Me.lbl_nzd_nzd.foreColor = Color.SeaGreen
+        Me.lbl_nzd.ForeColor = Color.SeaGreen
+        Me.lbl_nzd_nzd.ForeColor = Color.SeaGreen
 
-        Me.lbl_rsd.foreColor = Color.SeaGreen
-        Me.lbl_rsd_rsd.foreColor = Color.SeaGreen
+        Me.lbl_rsd.ForeColor = Color.SeaGreen
+        Me.lbl_rsd_rsd.ForeColor = Color.SeaGreen
 
-        Me.lbl_uah.foreColor = Color.SeaGreen
-        Me.lbl_uah_uah.foreColor = Color.SeaGreen
+        Me.lbl_uah.ForeColor = Color.SeaGreen
+        Me.lbl_uah_uah.ForeColor = Color.SeaGreen
 
-        Me.lbl_aed.foreColor = Color.SeaGreen
-        Me.lbl_aed_aed.foreColor = Color.SeaGreen
+        Me.lbl_aed.ForeColor = Color.SeaGreen
+        Me.lbl_aed_aed.ForeColor = Color.SeaGreen
 
-        Me.lbl_xau.foreColor = Color.SeaGreen
-        Me.lbl_xau_xau.foreColor = Color.SeaGreen
+        Me.lbl_xau.ForeColor = Color.SeaGreen
+        Me.lbl_xau_xau.ForeColor = Color.SeaGreen
 
-        Me.lbl_xdr.foreColor = Color.SeaGreen
-        Me.lbl_xdr_xdr.foreColor = Color.SeaGreen
+        Me.lbl_xdr.ForeColor = Color.SeaGreen
+        Me.lbl_xdr_xdr.ForeColor = Color.SeaGreen
 
     End Sub
 
@@ -497,14 +497,14 @@ Partial Public Class frm_convertor_valutar
 
             ' Versions are compared part by part, so "1.2.10" is newer than "1.2.9" and older than
             ' "1.3.0". A line that is empty, missing or not a version throws and lands in the Catch.
-            Dim versiunea_curenta_afisare As Version = New Version(versiunea_curenta)
-            Dim versiunea_online_afisare As Version = New Version(versiunea_online)
+            Dim numar_versiune_curenta As Version = New Version(versiunea_curenta)
+            Dim numar_versiune_online As Version = New Version(versiunea_online)
 
-            If versiunea_curenta_afisare < versiunea_online_afisare Then
+            If numar_versiune_curenta < numar_versiune_online Then
                 ActualizareDisponibila = True
             End If
 
-            If versiunea_curenta_afisare = versiunea_online_afisare Then
+            If numar_versiune_curenta = numar_versiune_online Then
                 If Me.Visible = True Then
                     MessageBox.Show(wnd_nvs_new_version_latest_version, "Convertor Valutar", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     ActualizareDisponibila = False
@@ -513,7 +513,7 @@ Partial Public Class frm_convertor_valutar
                 End If
             End If
 
-            If versiunea_curenta_afisare > versiunea_online_afisare Then
+            If numar_versiune_curenta > numar_versiune_online Then
                 ActualizareDisponibila = False
             End If
 

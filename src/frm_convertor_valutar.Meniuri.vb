@@ -5,7 +5,7 @@ Partial Public Class frm_convertor_valutar
     ''' Tick counter for tmr_actualizare_Tick. It rises by one on every tick and goes back to 0 only
     ''' right after an automatic refresh. A refresh fires once it reaches the chosen period.
     ''' </summary>
-    Dim a As Integer
+    Dim numar_tickuri As Integer
 
     'JPY
     Private Sub lbl_jpy_MouseClick(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles lbl_jpy.MouseClick
@@ -667,7 +667,7 @@ Partial Public Class frm_convertor_valutar
     Private Sub tmr_actualizare_Tick(sender As System.Object, e As System.EventArgs) Handles tmr_actualizare.Tick
         ' The count rises on every tick before any setting is read, including ticks where no
         ' refresh is due.
-        a += 1
+        numar_tickuri += 1
 
         ' Both settings are stored as strings. "1" turns automatic refresh on, while "0" or an
         ' empty string turn the timer off. Any other value leaves the timer ticking without
@@ -687,48 +687,48 @@ Partial Public Class frm_convertor_valutar
                 ' after more ticks than that have passed. The real interval is that count times
                 ' tmr_actualizare.Interval. For example, a 60000 ms interval would make "15" a
                 ' refresh every 15 minutes.
-                If a >= 15 Then
+                If numar_tickuri >= 15 Then
                     ' The picker is set to the current moment before the fetch runs.
                     DateTimePicker1.Value = DateTime.Now
                     preluare_curs_bnr_actual()
                     ' The reset comes after the fetch, so the next refresh is a full period later.
                     ' With "30", refreshes land on ticks 30, 60, 90 counted from start.
-                    a = 0
+                    numar_tickuri = 0
                 End If
 
             ElseIf My.Settings.perioada_actualizare = "30" Then
-                If a >= 30 Then
+                If numar_tickuri >= 30 Then
                     DateTimePicker1.Value = DateTime.Now
                     preluare_curs_bnr_actual()
-                    a = 0
+                    numar_tickuri = 0
                 End If
 
             ElseIf My.Settings.perioada_actualizare = "60" Then
-                If a >= 60 Then
+                If numar_tickuri >= 60 Then
                     DateTimePicker1.Value = DateTime.Now
                     preluare_curs_bnr_actual()
-                    a = 0
+                    numar_tickuri = 0
                 End If
 
             ElseIf My.Settings.perioada_actualizare = "120" Then
-                If a >= 120 Then
+                If numar_tickuri >= 120 Then
                     DateTimePicker1.Value = DateTime.Now
                     preluare_curs_bnr_actual()
-                    a = 0
+                    numar_tickuri = 0
                 End If
 
             ElseIf My.Settings.perioada_actualizare = "240" Then
-                If a >= 240 Then
+                If numar_tickuri >= 240 Then
                     DateTimePicker1.Value = DateTime.Now
                     preluare_curs_bnr_actual()
-                    a = 0
+                    numar_tickuri = 0
                 End If
 
             ElseIf My.Settings.perioada_actualizare = "480" Then
-                If a >= 480 Then
+                If numar_tickuri >= 480 Then
                     DateTimePicker1.Value = DateTime.Now
                     preluare_curs_bnr_actual()
-                    a = 0
+                    numar_tickuri = 0
                 End If
 
             Else

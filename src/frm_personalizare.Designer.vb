@@ -25,7 +25,7 @@ Partial Class frm_personalizare
         Me.Panel1 = New System.Windows.Forms.Panel()
         Me.lbl_header_personalizare = New System.Windows.Forms.Label()
         Me.Panel2 = New System.Windows.Forms.Panel()
-        Me.chb_porinre_automata = New System.Windows.Forms.CheckBox()
+        Me.chb_pornire_automata = New System.Windows.Forms.CheckBox()
         Me.chb_actualizare_automata = New System.Windows.Forms.CheckBox()
         Me.cmb_perioada = New System.Windows.Forms.ComboBox()
         Me.lbl_limbaj = New System.Windows.Forms.Label()
@@ -73,13 +73,13 @@ Partial Class frm_personalizare
         Me.Panel2.Size = New System.Drawing.Size(488, 16)
         Me.Panel2.TabIndex = 1
         '
-        'chb_porinre_automata
+        'chb_pornire_automata
         '
-        Me.chb_porinre_automata.AutoSize = True
-        Me.chb_porinre_automata.Location = New System.Drawing.Point(19, 105)
-        Me.chb_porinre_automata.Name = "chb_porinre_automata"
-        Me.chb_porinre_automata.TabIndex = 2
-        Me.chb_porinre_automata.Text = "Pornire automată"
+        Me.chb_pornire_automata.AutoSize = True
+        Me.chb_pornire_automata.Location = New System.Drawing.Point(19, 105)
+        Me.chb_pornire_automata.Name = "chb_pornire_automata"
+        Me.chb_pornire_automata.TabIndex = 2
+        Me.chb_pornire_automata.Text = "Pornire automată"
         '
         'chb_actualizare_automata
         '
@@ -190,7 +190,7 @@ Partial Class frm_personalizare
         Me.Controls.Add(Me.lbl_limbaj)
         Me.Controls.Add(Me.cmb_perioada)
         Me.Controls.Add(Me.chb_actualizare_automata)
-        Me.Controls.Add(Me.chb_porinre_automata)
+        Me.Controls.Add(Me.chb_pornire_automata)
         Me.Controls.Add(Me.Panel2)
         Me.Controls.Add(Me.Panel1)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
@@ -209,7 +209,7 @@ Partial Class frm_personalizare
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
     Friend WithEvents lbl_header_personalizare As System.Windows.Forms.Label
     Friend WithEvents Panel2 As System.Windows.Forms.Panel
-    Friend WithEvents chb_porinre_automata As System.Windows.Forms.CheckBox
+    Friend WithEvents chb_pornire_automata As System.Windows.Forms.CheckBox
     Friend WithEvents chb_actualizare_automata As System.Windows.Forms.CheckBox
     Friend WithEvents cmb_perioada As System.Windows.Forms.ComboBox
     Friend WithEvents lbl_limbaj As System.Windows.Forms.Label

@@ -14,7 +14,7 @@ Public Class frm_personalizare
         incarcare = True
         My.Forms.frm_convertor_valutar.incarcare_limbaj()
         completare_perioade()
-        chb_porinre_automata.Checked = My.Settings.pornire_automata = "1"
+        chb_pornire_automata.Checked = My.Settings.pornire_automata = "1"
         chb_actualizare_automata.Checked = My.Settings.actualizare_automata = "1"
         cmb_perioada.SelectedIndex = Array.IndexOf(perioade, My.Settings.perioada_actualizare)
         cmb_limbaj.SelectedIndex = Array.IndexOf(limbaje, My.Settings.limbaj)
@@ -30,9 +30,9 @@ Public Class frm_personalizare
         cmb_perioada.SelectedIndex = selectie
     End Sub
 
-    Private Sub chb_porinre_automata_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chb_porinre_automata.CheckedChanged
+    Private Sub chb_pornire_automata_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chb_pornire_automata.CheckedChanged
         If incarcare Then Exit Sub
-        My.Settings.pornire_automata = If(chb_porinre_automata.Checked, "1", "0")
+        My.Settings.pornire_automata = If(chb_pornire_automata.Checked, "1", "0")
         My.Settings.Save()
     End Sub
 

@@ -91,7 +91,7 @@ Public Class WindowTests
         main.personalizare_tsmi.PerformClick()
         Dim window = Forms.frm_personalizare
         Assert.True(window.Visible)
-        window.chb_porinre_automata.Checked = True
+        window.chb_pornire_automata.Checked = True
         window.chb_actualizare_automata.Checked = True
         window.cmb_perioada.SelectedIndex = 2
         window.cmb_limbaj.SelectedIndex = 0
@@ -108,7 +108,7 @@ Public Class WindowTests
 
         main.personalizare_tsmi.PerformClick()
         window = Forms.frm_personalizare
-        Assert.True(window.chb_porinre_automata.Checked)
+        Assert.True(window.chb_pornire_automata.Checked)
         Assert.True(window.chb_actualizare_automata.Checked)
         Assert.Equal("1 ore", window.cmb_perioada.Text)
         Assert.Equal("Română", window.cmb_limbaj.Text)
