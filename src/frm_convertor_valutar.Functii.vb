@@ -309,13 +309,12 @@ Partial Public Class frm_convertor_valutar
         ' and markup 0 give 0.00012345 * 100 * 1.19 = 0.01469055, shown as "0.0147". CDbl here
         ' throws on an empty or non-numeric rate, whereas Val returns 0.
         If Me.txt_moneda.Text = "HUF" OrElse Me.txt_moneda.Text = "JPY" Then
-            rezultat = (Val(CDbl(rata_de_schimb) / 10000) * (Val(valoare_de_convertit)) * (Val(Me.lbl_valoare_valuta.Text))) * ((Val(cota_tva) + 100) / 100) * CDbl(((Val(adaos_standard) + 100) / 100).ToString)
+            rezultat = (CDbl(rata_de_schimb) / 10000 * Val(valoare_de_convertit) * Val(Me.lbl_valoare_valuta.Text)) * ((Val(cota_tva) + 100) / 100) * ((Val(adaos_standard) + 100) / 100)
         Else
             ' Val reads only a dot as the decimal separator and stops at the first other
-            ' character, so "19,5" counts as 19 and an empty box counts as 0. The markup factor
-            ' goes through ToString and CDbl, which both use the current culture. A product beyond
-            ' the Decimal range throws on assignment.
-            rezultat = (Val(rata_de_schimb) * Val(valoare_de_convertit) * Val(Me.lbl_valoare_valuta.Text)) * ((Val(cota_tva) + 100) / 100) * CDbl(((Val(adaos_standard) + 100) / 100).ToString)
+            ' character, so "19,5" counts as 19 and an empty box counts as 0. A product beyond the
+            ' Decimal range throws on assignment.
+            rezultat = (Val(rata_de_schimb) * Val(valoare_de_convertit) * Val(Me.lbl_valoare_valuta.Text)) * ((Val(cota_tva) + 100) / 100) * ((Val(adaos_standard) + 100) / 100)
         End If
 
         Me.txt_valoare_rezultata.Text = Decimal.Round(rezultat, 4).ToString("f4")
@@ -482,15 +481,14 @@ Partial Public Class frm_convertor_valutar
         End Try
 
         Try
-            update_versiune.DownloadFile("http://actualizare.northwindlabs.example/convertor-valutar/vr.soldafen", "c:\temp\vr.soldafen")
+            update_versiune.DownloadFile("http://actualizare.northwindlabs.example/convertor-valutar/vr.soldafen", locatie_fisier)
 
-            Dim versiune_curenta As String = My.Settings.versiune_curenta
-            Dim pointer_fisier As IO.StreamReader = IO.File.OpenText("c:\temp\vr.soldafen")
+            Dim pointer_fisier As IO.StreamReader = IO.File.OpenText(locatie_fisier)
 
             Dim versiunea_curenta As String
             Dim versiunea_online As String
 
-            versiunea_curenta = versiune_curenta
+            versiunea_curenta = My.Settings.versiune_curenta
             versiunea_online = pointer_fisier.ReadLine
             ' Closed before the line is parsed, so a parse failure leaves no file open.
             pointer_fisier.Close()
@@ -551,8 +549,7 @@ Partial Public Class frm_convertor_valutar
 
             ' Keeps the first three characters, so "1.2.5" gives "1.2". A stored version shorter
             ' than three characters throws, and msg_versiune then keeps its previous value.
-            Dim variabila_indexare_versiune As String = My.Settings.versiune_curenta.Substring(0, 3)
-            msg_versiune = variabila_indexare_versiune
+            msg_versiune = My.Settings.versiune_curenta.Substring(0, 3)
 
         Catch ex As Exception
 

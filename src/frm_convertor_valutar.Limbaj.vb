@@ -13,18 +13,14 @@ Partial Public Class frm_convertor_valutar
         ' If the file is missing or a read fails, the exception is dropped, and any texts applied
         ' before the failure stay in place.
         Try
-            Dim cds As String
             ' Only "ro", "en" and an empty setting are mapped. Any other value leaves
             ' limbaj_selectat as it was, so that value decides which file is opened.
             If My.Settings.limbaj = "ro" Then
-                cds = "romanian"
-                limbaj_selectat = cds
+                limbaj_selectat = "romanian"
             ElseIf My.Settings.limbaj = "en" Then
-                cds = "english"
-                limbaj_selectat = cds
+                limbaj_selectat = "english"
             ElseIf My.Settings.limbaj = String.Empty Then
-                cds = "english"
-                limbaj_selectat = cds
+                limbaj_selectat = "english"
             End If
 
             'citire informatii din fisier
